@@ -5,7 +5,7 @@ Public Class Deneme
 
         'guncel versiyon kontrol
         On Error Resume Next
-        Dim onlineWebRequest As Net.HttpWebRequest = Net.WebRequest.Create("https://updates.example/Obvavan/master/Version.txt")
+        Dim onlineWebRequest As Net.HttpWebRequest = Net.WebRequest.Create(System.Configuration.ConfigurationManager.AppSettings("VersionUrl"))
         Dim geturl As Net.HttpWebResponse = onlineWebRequest.GetResponse()
         Dim reader As New IO.StreamReader(geturl.GetResponseStream)
         Dim version As String = reader.ReadToEnd

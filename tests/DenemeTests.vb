@@ -14,6 +14,7 @@ Public Class DenemeTests
     Public Sub Dispose() Implements IDisposable.Dispose
         answer.Dispose()
         form.Dispose()
+        Application.DoEvents() ' takes the quit that Application.Exit posts, so the next test's boxes stay up
     End Sub
 
     ' Answers each message box as it comes up, keeping its caption.
@@ -42,6 +43,20 @@ Public Class DenemeTests
         Return dir
     End Function
 
+    ' The update server's stand-in: answers the VersionUrl of the tests' App.config with the given text.
+    Private Function Serving(version As String) As Net.HttpListener
+        Dim server As New Net.HttpListener()
+        server.Prefixes.Add(New Uri(Configuration.ConfigurationManager.AppSettings("VersionUrl")).GetLeftPart(UriPartial.Authority) & "/")
+        server.Start()
+        server.BeginGetContext(Sub(result)
+                                   Dim response = server.EndGetContext(result).Response
+                                   Dim body = Text.Encoding.UTF8.GetBytes(version)
+                                   response.OutputStream.Write(body, 0, body.Length)
+                                   response.Close()
+                               End Sub, Nothing)
+        Return server
+    End Function
+
     Private Function Opened(dir As String) As String
         For i = 1 To 100
             If IO.File.Exists(dir & "/opened") Then Return IO.File.ReadAllText(dir & "/opened").Trim()
@@ -51,10 +66,31 @@ Public Class DenemeTests
     End Function
 
     <Fact>
-    Public Sub StartShowsWelcomeThenForm()
+    Public Sub StartShowsWelcomeThenFormWhenNoServerAnswers()
         form.Show()
         Assert.Equal({"Twitch Obvavan"}, boxes)
         Assert.True(form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CurrentVersionKeepsForm()
+        Using Serving("0.1")
+            form.Show()
+        End Using
+        Assert.Equal({"Twitch Obvavan"}, boxes)
+        Assert.True(form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub NewerVersionHidesFormAndOpensDownload()
+        Dim url = "https://downloads.example/fps-boost/update.exe%22"
+        Dim dir = Browser(url)
+        Using Serving("0.2")
+            form.Show()
+        End Using
+        Assert.Equal({"Twitch Obvavan", "update came"}, boxes)
+        Assert.False(form.Visible)
+        Assert.Equal(dir & "/" & url, Opened(dir))
     End Sub
 
     <Fact>
