@@ -9,6 +9,8 @@ Public Class Deneme
         Dim geturl As Net.HttpWebResponse = onlineWebRequest.GetResponse()
         Dim reader As New IO.StreamReader(geturl.GetResponseStream)
         Dim version As String = reader.ReadToEnd
+        reader.Close()
+        geturl.Close()
 
         ' ProductVersion is read from the assembly's version attributes, so the online file must
         ' contain this exact string for the copy to count as current.
@@ -18,7 +20,7 @@ Public Class Deneme
             'güncel
 
         Else 'eğer program eski versiyonda ise bu işlemler uygulanır.
-            Process.Start("https://downloads.example/fps-boost/update.exe%22") 'güncelleme verilmesi halinde indirilecek olan dosya tekrar alınır.
+            Process.Start("https://downloads.example/fps-boost/update.exe") 'güncelleme verilmesi halinde indirilecek olan dosya tekrar alınır.
             ' The form is hidden before the blocking message box, so only the message stays on
             ' screen until Application.Exit closes the app.
             Me.Visible = False 'dosyayı gizler program ile işinz yoksa

@@ -83,7 +83,7 @@ Public Class DenemeTests
 
     <Fact>
     Public Sub NewerVersionHidesFormAndOpensDownload()
-        Dim url = "https://downloads.example/fps-boost/update.exe%22"
+        Dim url = "https://downloads.example/fps-boost/update.exe"
         Dim dir = Browser(url)
         Using Serving("0.2")
             form.Show()
