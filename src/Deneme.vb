@@ -31,7 +31,7 @@ Public Class Deneme
         End If
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Youtube.Click
+    Private Sub Youtube_Click(sender As Object, e As EventArgs) Handles Youtube.Click
         MessageBox.Show("Youtube Kanalım :)", "Youtube")
         System.Diagnostics.Process.Start("https://www.youtube.com/channel/UCexamplechannel000000000")
 
