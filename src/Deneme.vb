@@ -6,11 +6,11 @@ Public Class Deneme
         'guncel versiyon kontrol
         On Error Resume Next
         Dim onlineWebRequest As Net.HttpWebRequest = Net.WebRequest.Create(System.Configuration.ConfigurationManager.AppSettings("VersionUrl"))
-        Dim geturl As Net.HttpWebResponse = onlineWebRequest.GetResponse()
-        Dim reader As New IO.StreamReader(geturl.GetResponseStream)
+        Dim response As Net.HttpWebResponse = onlineWebRequest.GetResponse()
+        Dim reader As New IO.StreamReader(response.GetResponseStream)
         Dim version As String = reader.ReadToEnd
         reader.Close()
-        geturl.Close()
+        response.Close()
 
         ' ProductVersion is read from the assembly's version attributes, so the online file must
         ' contain this exact string for the copy to count as current.
